@@ -14,7 +14,7 @@ Public Class ApplicationMain
 
     Public Sub apiGetNews()
         Dim apiNEWS As New XmlDocument()
-        apiNEWS.Load("https://news.example/programs/getpagehtml/api.xml")
+        apiNEWS.Load(My.Settings.newsApiAddress)
 
         Dim listNews As XmlNodeList = apiNEWS.GetElementsByTagName("query")
 
@@ -155,7 +155,7 @@ Public Class ApplicationMain
     End Sub
 
     Private Sub ZenlerioAPIToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ZenlerioAPIToolStripMenuItem.Click
-        Process.Start("https://news.example/programs/getpagehtml/api.xml")
+        Process.Start(My.Settings.newsApiAddress)
     End Sub
 
     Private Sub YouTubeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles YouTubeToolStripMenuItem.Click

@@ -27,6 +27,15 @@ Namespace My
             End If
         End Sub
 
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://news.example/programs/getpagehtml/api.xml")>  _
+        Public ReadOnly Property newsApiAddress() As String
+            Get
+                Return CType(Me("newsApiAddress"),String)
+            End Get
+        End Property
+
         Public Shared ReadOnly Property [Default]() As MySettings
             Get
                 ' Once registered, later calls skip the lock.
@@ -45,4 +54,17 @@ Namespace My
             End Get
         End Property
     End Class
+
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()>  _
+    Friend Module MySettingsProperty
+
+        <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")>  _
+        Friend ReadOnly Property Settings() As Global.GetPageHTML.My.MySettings
+            Get
+                Return Global.GetPageHTML.My.MySettings.Default
+            End Get
+        End Property
+    End Module
 End Namespace
