@@ -229,7 +229,7 @@ Public Class ApplicationMain
     End Sub
 
     Private Sub webPageZenlerioContext_Click(sender As Object, e As EventArgs) Handles webPageZenlerioContext.Click
-
+        Process.Start("https://homepage.example")
     End Sub
 
     Private Sub NewestGetPageHTMLVersionToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NewestGetPageHTMLVersionToolStripMenuItem.Click
