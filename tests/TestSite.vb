@@ -17,13 +17,9 @@ Public Class TestSite
         listener.Start()
         Dim server As New Thread(AddressOf Serve) With {.IsBackground = True}
         server.Start()
-        Pages("/api.xml") = News("enabled", "Hello from the test.", "v.9.9.9.9 test", Address & "download.exe")
+        Pages("/api.xml") = "<api><query><status>enabled</status><news>Hello from the test.</news><version>v.9.9.9.9 test</version>" &
+            "<newestdownload>" & Address & "download.exe</newestdownload></query></api>"
     End Sub
-
-    Public Shared Function News(status As String, message As String, version As String, download As String) As String
-        Return "<api><query><status>" & status & "</status><news>" & message & "</news><version>" & version &
-            "</version><newestdownload>" & download & "</newestdownload></query></api>"
-    End Function
 
     Private Sub Serve()
         Do
