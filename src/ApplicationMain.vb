@@ -41,13 +41,17 @@ Public Class ApplicationMain
     Sub functionGetHTMLCLIENTPAGE()
 
         Dim ESCAPED As String = System.Environment.NewLine
-        Dim webpageString As System.Net.WebRequest = System.Net.WebRequest.Create(pageURL.Text)
-        Using webpage As System.Net.WebResponse = webpageString.GetResponse()
-            Using read As New System.IO.StreamReader(webpage.GetResponseStream())
-                Dim pageHTML = read.ReadToEnd()
-                Output.Text = "This is the HTML Code of: " + pageURL.Text + ESCAPED + ESCAPED + pageHTML
+        Try
+            Dim webpageString As System.Net.WebRequest = System.Net.WebRequest.Create(pageURL.Text)
+            Using webpage As System.Net.WebResponse = webpageString.GetResponse()
+                Using read As New System.IO.StreamReader(webpage.GetResponseStream())
+                    Dim pageHTML = read.ReadToEnd()
+                    Output.Text = "This is the HTML Code of: " + pageURL.Text + ESCAPED + ESCAPED + pageHTML
+                End Using
             End Using
-        End Using
+        Catch ex As Exception
+            Output.Text = "Error: Could not get the HTML Code of: " + pageURL.Text + ESCAPED + ESCAPED + ex.Message
+        End Try
 
     End Sub
 

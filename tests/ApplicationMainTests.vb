@@ -12,6 +12,9 @@ Public Class ApplicationMainTests
                 Assert.Equal("This is the HTML Code of: " & site.Address & "page.html" & Environment.NewLine & Environment.NewLine &
                              "<html><body>served</body></html>", window.Output.Text)
                 Assert.True(window.copyToClipboard.Visible)
+                window.pageURL.Text = site.Address & "missing.html"
+                window.functionGetHTML.PerformClick()
+                Assert.StartsWith("Error: Could not get the HTML Code of: " & site.Address & "missing.html", window.Output.Text)
             End Sub)
     End Sub
 
