@@ -164,46 +164,62 @@ Public Class ApplicationMain
 
     Private Sub YouTubeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles YouTubeToolStripMenuItem.Click
         Dim ESCAPED As String = System.Environment.NewLine
-        Dim webpageString As System.Net.WebRequest = System.Net.WebRequest.Create("https://youtube.com")
-        Using webpage As System.Net.WebResponse = webpageString.GetResponse()
-            Using read As New System.IO.StreamReader(webpage.GetResponseStream())
-                Dim pageHTML = read.ReadToEnd()
-                Output.Text = "This is the HTML Code of: YouTube" + ESCAPED + ESCAPED + pageHTML
+        Try
+            Dim webpageString As System.Net.WebRequest = System.Net.WebRequest.Create("https://youtube.com")
+            Using webpage As System.Net.WebResponse = webpageString.GetResponse()
+                Using read As New System.IO.StreamReader(webpage.GetResponseStream())
+                    Dim pageHTML = read.ReadToEnd()
+                    Output.Text = "This is the HTML Code of: YouTube" + ESCAPED + ESCAPED + pageHTML
+                End Using
             End Using
-        End Using
+        Catch ex As Exception
+            Output.Text = "Error: Could not get the HTML Code of: YouTube" + ESCAPED + ESCAPED + ex.Message
+        End Try
     End Sub
 
     Private Sub GoogleToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles GoogleToolStripMenuItem.Click
         Dim ESCAPED As String = System.Environment.NewLine
-        Dim webpageString As System.Net.WebRequest = System.Net.WebRequest.Create("https://google.com")
-        Using webpage As System.Net.WebResponse = webpageString.GetResponse()
-            Using read As New System.IO.StreamReader(webpage.GetResponseStream())
-                Dim pageHTML = read.ReadToEnd()
-                Output.Text = "This is the HTML Code of: Google" + ESCAPED + ESCAPED + pageHTML
+        Try
+            Dim webpageString As System.Net.WebRequest = System.Net.WebRequest.Create("https://google.com")
+            Using webpage As System.Net.WebResponse = webpageString.GetResponse()
+                Using read As New System.IO.StreamReader(webpage.GetResponseStream())
+                    Dim pageHTML = read.ReadToEnd()
+                    Output.Text = "This is the HTML Code of: Google" + ESCAPED + ESCAPED + pageHTML
+                End Using
             End Using
-        End Using
+        Catch ex As Exception
+            Output.Text = "Error: Could not get the HTML Code of: Google" + ESCAPED + ESCAPED + ex.Message
+        End Try
     End Sub
 
     Private Sub InstagramToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles InstagramToolStripMenuItem.Click
         Dim ESCAPED As String = System.Environment.NewLine
-        Dim webpageString As System.Net.WebRequest = System.Net.WebRequest.Create("https://instagram.com")
-        Using webpage As System.Net.WebResponse = webpageString.GetResponse()
-            Using read As New System.IO.StreamReader(webpage.GetResponseStream())
-                Dim pageHTML = read.ReadToEnd()
-                Output.Text = "This is the HTML Code of: Instagram" + ESCAPED + ESCAPED + pageHTML
+        Try
+            Dim webpageString As System.Net.WebRequest = System.Net.WebRequest.Create("https://instagram.com")
+            Using webpage As System.Net.WebResponse = webpageString.GetResponse()
+                Using read As New System.IO.StreamReader(webpage.GetResponseStream())
+                    Dim pageHTML = read.ReadToEnd()
+                    Output.Text = "This is the HTML Code of: Instagram" + ESCAPED + ESCAPED + pageHTML
+                End Using
             End Using
-        End Using
+        Catch ex As Exception
+            Output.Text = "Error: Could not get the HTML Code of: Instagram" + ESCAPED + ESCAPED + ex.Message
+        End Try
     End Sub
 
     Private Sub AmazonToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AmazonToolStripMenuItem.Click
         Dim ESCAPED As String = System.Environment.NewLine
-        Dim webpageString As System.Net.WebRequest = System.Net.WebRequest.Create("https://amazon.com")
-        Using webpage As System.Net.WebResponse = webpageString.GetResponse()
-            Using read As New System.IO.StreamReader(webpage.GetResponseStream())
-                Dim pageHTML = read.ReadToEnd()
-                Output.Text = "This is the HTML Code of: Amazon" + ESCAPED + ESCAPED + pageHTML
+        Try
+            Dim webpageString As System.Net.WebRequest = System.Net.WebRequest.Create("https://amazon.com")
+            Using webpage As System.Net.WebResponse = webpageString.GetResponse()
+                Using read As New System.IO.StreamReader(webpage.GetResponseStream())
+                    Dim pageHTML = read.ReadToEnd()
+                    Output.Text = "This is the HTML Code of: Amazon" + ESCAPED + ESCAPED + pageHTML
+                End Using
             End Using
-        End Using
+        Catch ex As Exception
+            Output.Text = "Error: Could not get the HTML Code of: Amazon" + ESCAPED + ESCAPED + ex.Message
+        End Try
     End Sub
 
     Private Sub DarkToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles DarkToolStripMenuItem1.Click

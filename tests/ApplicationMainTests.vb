@@ -114,6 +114,9 @@ Public Class ApplicationMainTests
                     s.Item1.PerformClick()
                     Assert.Equal("This is the HTML Code of: " & s.Item2 & Environment.NewLine & Environment.NewLine & "<title>" & s.Item2 & "</title>", window.Output.Text)
                 Next
+                site.Pages.TryRemove("/amazon.com/", Nothing)
+                window.AmazonToolStripMenuItem.PerformClick()
+                Assert.StartsWith("Error: Could not get the HTML Code of: Amazon", window.Output.Text)
             End Sub)
     End Sub
 
