@@ -14,7 +14,12 @@ Public Class ApplicationMain
 
     Public Sub apiGetNews()
         Dim apiNEWS As New XmlDocument()
-        apiNEWS.Load(My.Settings.newsApiAddress)
+        '' If the news can't be loaded, the next tick tries again.
+        Try
+            apiNEWS.Load(My.Settings.newsApiAddress)
+        Catch
+            Exit Sub
+        End Try
 
         Dim listNews As XmlNodeList = apiNEWS.GetElementsByTagName("query")
 

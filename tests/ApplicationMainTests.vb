@@ -22,6 +22,9 @@ Public Class ApplicationMainTests
     Public Sub NewsCheckShowsTheNewsOnceAndStopsAfterItIsClosed()
         TestSite.WithMainWindow(
             Sub(window)
+                GetPageHTML.My.MySettings.Default("newsApiAddress") = site.Address & "missing.xml"
+                window.apiGetNews()
+                GetPageHTML.My.MySettings.Default("newsApiAddress") = site.Address & "api.xml"
                 TestSite.WaitFor(Function() TestSite.NewsWindow().Visible)
                 Assert.Equal("v.9.9.9.9 test", window.versionTitle.Text)
                 Assert.Equal("Hello from the test.", TestSite.NewsWindow().newsBox.Text)
