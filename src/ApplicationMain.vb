@@ -259,7 +259,11 @@ Public Class ApplicationMain
 
     Private Sub NewestGetPageHTMLVersionToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NewestGetPageHTMLVersionToolStripMenuItem.Click
         MsgBox("Warning be sure to drag the newest Version to your Desktop, so the program can download the newest version to your Documents! Download Starting in 5 Seconds.")
-        My.Computer.Network.DownloadFile(downloadNewest, My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\getPageHTML.exe")
+        Try
+            My.Computer.Network.DownloadFile(downloadNewest, My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\getPageHTML.exe")
+        Catch ex As Exception
+            MsgBox("Warning: " + vbNewLine + "Download failed: " + ex.Message)
+        End Try
     End Sub
 
     '' Check if the User is connected to the Internet

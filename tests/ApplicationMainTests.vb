@@ -130,6 +130,7 @@ Public Class ApplicationMainTests
         File.Delete(target)
         TestSite.WithMainWindow(
             Sub(window)
+                Assert.True(TestSite.ClickThroughMessageBox(AddressOf window.NewestGetPageHTMLVersionToolStripMenuItem.PerformClick))
                 window.apiGetNews()
                 Assert.True(TestSite.ClickThroughMessageBox(AddressOf window.NewestGetPageHTMLVersionToolStripMenuItem.PerformClick))
             End Sub)

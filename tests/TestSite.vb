@@ -74,14 +74,14 @@ Public Class TestSite
         Assert.True(condition())
     End Sub
 
-    '' Clicks and closes the modal message box that the click shows; returns whether one was shown.
+    '' Clicks and closes the modal message boxes that the click shows; returns whether one was shown.
     Public Shared Function ClickThroughMessageBox(click As Action) As Boolean
         Dim shown = False
         Dim closer As New Windows.Forms.Timer With {.Interval = 300}
         AddHandler closer.Tick,
             Sub()
                 For Each open As Form In Application.OpenForms
-                    If open.Modal Then shown = True : open.Close() : closer.Stop() : Exit For
+                    If open.Modal Then shown = True : open.Close() : Exit For
                 Next
             End Sub
         closer.Start()
