@@ -80,9 +80,11 @@ Public Class ApplicationMain
 
             System.Threading.Thread.Sleep(1000)
             Output.Text = "Getting HTML Code of: " + pageURL.Text
+            Output.Refresh()
 
             System.Threading.Thread.Sleep(1000)
             Output.Text = "Got HTML, downloading..."
+            Output.Refresh()
             System.Threading.Thread.Sleep(1000)
             '' Execute function to start client
             functionGetHTMLCLIENTPAGE()
