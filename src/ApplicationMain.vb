@@ -47,8 +47,8 @@ Public Class ApplicationMain
 
         Dim ESCAPED As String = System.Environment.NewLine
         Try
-            Dim webpageString As System.Net.WebRequest = System.Net.WebRequest.Create(pageURL.Text)
-            Using webpage As System.Net.WebResponse = webpageString.GetResponse()
+            Dim webpageRequest As System.Net.WebRequest = System.Net.WebRequest.Create(pageURL.Text)
+            Using webpage As System.Net.WebResponse = webpageRequest.GetResponse()
                 Using read As New System.IO.StreamReader(webpage.GetResponseStream())
                     Dim pageHTML = read.ReadToEnd()
                     Output.Text = "This is the HTML Code of: " + pageURL.Text + ESCAPED + ESCAPED + pageHTML
@@ -172,8 +172,8 @@ Public Class ApplicationMain
     Private Sub YouTubeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles YouTubeToolStripMenuItem.Click
         Dim ESCAPED As String = System.Environment.NewLine
         Try
-            Dim webpageString As System.Net.WebRequest = System.Net.WebRequest.Create("https://youtube.com")
-            Using webpage As System.Net.WebResponse = webpageString.GetResponse()
+            Dim webpageRequest As System.Net.WebRequest = System.Net.WebRequest.Create("https://youtube.com")
+            Using webpage As System.Net.WebResponse = webpageRequest.GetResponse()
                 Using read As New System.IO.StreamReader(webpage.GetResponseStream())
                     Dim pageHTML = read.ReadToEnd()
                     Output.Text = "This is the HTML Code of: YouTube" + ESCAPED + ESCAPED + pageHTML
@@ -187,8 +187,8 @@ Public Class ApplicationMain
     Private Sub GoogleToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles GoogleToolStripMenuItem.Click
         Dim ESCAPED As String = System.Environment.NewLine
         Try
-            Dim webpageString As System.Net.WebRequest = System.Net.WebRequest.Create("https://google.com")
-            Using webpage As System.Net.WebResponse = webpageString.GetResponse()
+            Dim webpageRequest As System.Net.WebRequest = System.Net.WebRequest.Create("https://google.com")
+            Using webpage As System.Net.WebResponse = webpageRequest.GetResponse()
                 Using read As New System.IO.StreamReader(webpage.GetResponseStream())
                     Dim pageHTML = read.ReadToEnd()
                     Output.Text = "This is the HTML Code of: Google" + ESCAPED + ESCAPED + pageHTML
@@ -202,8 +202,8 @@ Public Class ApplicationMain
     Private Sub InstagramToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles InstagramToolStripMenuItem.Click
         Dim ESCAPED As String = System.Environment.NewLine
         Try
-            Dim webpageString As System.Net.WebRequest = System.Net.WebRequest.Create("https://instagram.com")
-            Using webpage As System.Net.WebResponse = webpageString.GetResponse()
+            Dim webpageRequest As System.Net.WebRequest = System.Net.WebRequest.Create("https://instagram.com")
+            Using webpage As System.Net.WebResponse = webpageRequest.GetResponse()
                 Using read As New System.IO.StreamReader(webpage.GetResponseStream())
                     Dim pageHTML = read.ReadToEnd()
                     Output.Text = "This is the HTML Code of: Instagram" + ESCAPED + ESCAPED + pageHTML
@@ -217,8 +217,8 @@ Public Class ApplicationMain
     Private Sub AmazonToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AmazonToolStripMenuItem.Click
         Dim ESCAPED As String = System.Environment.NewLine
         Try
-            Dim webpageString As System.Net.WebRequest = System.Net.WebRequest.Create("https://amazon.com")
-            Using webpage As System.Net.WebResponse = webpageString.GetResponse()
+            Dim webpageRequest As System.Net.WebRequest = System.Net.WebRequest.Create("https://amazon.com")
+            Using webpage As System.Net.WebResponse = webpageRequest.GetResponse()
                 Using read As New System.IO.StreamReader(webpage.GetResponseStream())
                     Dim pageHTML = read.ReadToEnd()
                     Output.Text = "This is the HTML Code of: Amazon" + ESCAPED + ESCAPED + pageHTML
