@@ -45,17 +45,17 @@ Public Class ApplicationMain
 
     Sub functionGetHTMLCLIENTPAGE()
 
-        Dim ESCAPED As String = System.Environment.NewLine
+        Dim lineBreak As String = System.Environment.NewLine
         Try
             Dim webpageRequest As System.Net.WebRequest = System.Net.WebRequest.Create(pageURL.Text)
             Using webpage As System.Net.WebResponse = webpageRequest.GetResponse()
                 Using read As New System.IO.StreamReader(webpage.GetResponseStream())
                     Dim pageHTML = read.ReadToEnd()
-                    Output.Text = "This is the HTML Code of: " + pageURL.Text + ESCAPED + ESCAPED + pageHTML
+                    Output.Text = "This is the HTML Code of: " + pageURL.Text + lineBreak + lineBreak + pageHTML
                 End Using
             End Using
         Catch ex As Exception
-            Output.Text = "Error: Could not get the HTML Code of: " + pageURL.Text + ESCAPED + ESCAPED + ex.Message
+            Output.Text = "Error: Could not get the HTML Code of: " + pageURL.Text + lineBreak + lineBreak + ex.Message
         End Try
 
     End Sub
@@ -170,62 +170,62 @@ Public Class ApplicationMain
     End Sub
 
     Private Sub YouTubeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles YouTubeToolStripMenuItem.Click
-        Dim ESCAPED As String = System.Environment.NewLine
+        Dim lineBreak As String = System.Environment.NewLine
         Try
             Dim webpageRequest As System.Net.WebRequest = System.Net.WebRequest.Create("https://youtube.com")
             Using webpage As System.Net.WebResponse = webpageRequest.GetResponse()
                 Using read As New System.IO.StreamReader(webpage.GetResponseStream())
                     Dim pageHTML = read.ReadToEnd()
-                    Output.Text = "This is the HTML Code of: YouTube" + ESCAPED + ESCAPED + pageHTML
+                    Output.Text = "This is the HTML Code of: YouTube" + lineBreak + lineBreak + pageHTML
                 End Using
             End Using
         Catch ex As Exception
-            Output.Text = "Error: Could not get the HTML Code of: YouTube" + ESCAPED + ESCAPED + ex.Message
+            Output.Text = "Error: Could not get the HTML Code of: YouTube" + lineBreak + lineBreak + ex.Message
         End Try
     End Sub
 
     Private Sub GoogleToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles GoogleToolStripMenuItem.Click
-        Dim ESCAPED As String = System.Environment.NewLine
+        Dim lineBreak As String = System.Environment.NewLine
         Try
             Dim webpageRequest As System.Net.WebRequest = System.Net.WebRequest.Create("https://google.com")
             Using webpage As System.Net.WebResponse = webpageRequest.GetResponse()
                 Using read As New System.IO.StreamReader(webpage.GetResponseStream())
                     Dim pageHTML = read.ReadToEnd()
-                    Output.Text = "This is the HTML Code of: Google" + ESCAPED + ESCAPED + pageHTML
+                    Output.Text = "This is the HTML Code of: Google" + lineBreak + lineBreak + pageHTML
                 End Using
             End Using
         Catch ex As Exception
-            Output.Text = "Error: Could not get the HTML Code of: Google" + ESCAPED + ESCAPED + ex.Message
+            Output.Text = "Error: Could not get the HTML Code of: Google" + lineBreak + lineBreak + ex.Message
         End Try
     End Sub
 
     Private Sub InstagramToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles InstagramToolStripMenuItem.Click
-        Dim ESCAPED As String = System.Environment.NewLine
+        Dim lineBreak As String = System.Environment.NewLine
         Try
             Dim webpageRequest As System.Net.WebRequest = System.Net.WebRequest.Create("https://instagram.com")
             Using webpage As System.Net.WebResponse = webpageRequest.GetResponse()
                 Using read As New System.IO.StreamReader(webpage.GetResponseStream())
                     Dim pageHTML = read.ReadToEnd()
-                    Output.Text = "This is the HTML Code of: Instagram" + ESCAPED + ESCAPED + pageHTML
+                    Output.Text = "This is the HTML Code of: Instagram" + lineBreak + lineBreak + pageHTML
                 End Using
             End Using
         Catch ex As Exception
-            Output.Text = "Error: Could not get the HTML Code of: Instagram" + ESCAPED + ESCAPED + ex.Message
+            Output.Text = "Error: Could not get the HTML Code of: Instagram" + lineBreak + lineBreak + ex.Message
         End Try
     End Sub
 
     Private Sub AmazonToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AmazonToolStripMenuItem.Click
-        Dim ESCAPED As String = System.Environment.NewLine
+        Dim lineBreak As String = System.Environment.NewLine
         Try
             Dim webpageRequest As System.Net.WebRequest = System.Net.WebRequest.Create("https://amazon.com")
             Using webpage As System.Net.WebResponse = webpageRequest.GetResponse()
                 Using read As New System.IO.StreamReader(webpage.GetResponseStream())
                     Dim pageHTML = read.ReadToEnd()
-                    Output.Text = "This is the HTML Code of: Amazon" + ESCAPED + ESCAPED + pageHTML
+                    Output.Text = "This is the HTML Code of: Amazon" + lineBreak + lineBreak + pageHTML
                 End Using
             End Using
         Catch ex As Exception
-            Output.Text = "Error: Could not get the HTML Code of: Amazon" + ESCAPED + ESCAPED + ex.Message
+            Output.Text = "Error: Could not get the HTML Code of: Amazon" + lineBreak + lineBreak + ex.Message
         End Try
     End Sub
 
