@@ -23,13 +23,13 @@ Public Class ApplicationMain
 
         Dim listNews As XmlNodeList = apiNEWS.GetElementsByTagName("query")
 
-        Dim apiNewsList As XmlNode
-        For Each apiNewsList In listNews
+        Dim apiNewsQuery As XmlNode
+        For Each apiNewsQuery In listNews
 
-            newsStatus = apiNewsList.Item("status").InnerText
-            newsMSG = apiNewsList.Item("news").InnerText
-            versionTitle.Text = apiNewsList.Item("version").InnerText
-            downloadNewest = apiNewsList.Item("newestdownload").InnerText
+            newsStatus = apiNewsQuery.Item("status").InnerText
+            newsMSG = apiNewsQuery.Item("news").InnerText
+            versionTitle.Text = apiNewsQuery.Item("version").InnerText
+            downloadNewest = apiNewsQuery.Item("newestdownload").InnerText
 
         Next
 
