@@ -276,7 +276,7 @@ Public Class ApplicationMain
 
         If My.Computer.Network.IsAvailable Then
             Try
-                Dim test As IPHostEntry = Dns.GetHostEntry("www.google.com")
+                Dns.GetHostEntry("www.google.com")
                 Return True
 
             Catch
